@@ -1,0 +1,31 @@
+Public Class AppointmentDetailsTests
+
+    <Fact>
+    Public Sub ListsTheMachinesAppointmentsOfEachType()
+        Dim machine As String = Site.NewMachine()
+        Dim other As String = Site.NewMachine()
+        Site.Book(machine, "P1", "Confirmed", #3/1/2026#, "N", "Y")
+        Site.Book(machine, "P2", "Unconfirmed", #3/10/2026#, "N", "N")
+        Site.Book(machine, "P3", "Cancelled", #3/15/2026#, "Y", "Y")
+        Site.Book(machine, Nothing, "NotRegistered", #3/31/2026#, "N", "N")
+        Site.Book(machine, "P5", "OutsideRange", #4/1/2026#, "N", "Y")
+        Site.Book(other, "P6", "OtherMachine", #3/5/2026#, "N", "Y")
+        Dim http As HttpClient = Site.Client("U1")
+        Dim expected As New Dictionary(Of String, String()) From {
+            {"APP", {"Confirmed", "Unconfirmed", "NotRegistered"}},
+            {"TOT", {"Confirmed", "Unconfirmed", "Cancelled", "NotRegistered"}},
+            {"NEW", {"NotRegistered"}},
+            {"CON", {"Confirmed"}},
+            {"CAN", {"Cancelled"}}}
+
+        For Each type As String In expected.Keys
+            Dim rows = Site.Rows(Site.Page(http, "Equipment=" & machine & "&FromDate=01/03/2026&ToDate=31/03/2026&Type=" & type))
+            Assert.Equal(expected(type), rows.Select(Function(r) r(2)).ToArray())
+            If type = "TOT" Then
+                Assert.Equal({"1", "P1", "Confirmed", "Machine " & machine, "01/03/2026", "09:30 AM", "01:30 PM", "Remarks of Confirmed"}, rows(0))
+                Assert.Equal({"2", "3", "4"}, rows.Skip(1).Select(Function(r) r(0)).ToArray())
+            End If
+        Next
+    End Sub
+
+End Class
