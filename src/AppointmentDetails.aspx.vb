@@ -37,17 +37,15 @@ Partial Public Class Radiology_AppointmentDetails
             ' An unrecognised type sets no data source, so the grid binds empty.
             Select Case sType
                 Case "APP"
-                    ' CopyToDataTable throws when no rows match, so an empty view lands in the
-                    ' catch and shows the failure message rather than an empty grid.
-                    grdApp.DataSource = dt.Select("[DBC_BOOKCANCEL]='N'").CopyToDataTable
+                    grdApp.DataSource = New DataView(dt, "[DBC_BOOKCANCEL]='N'", "", DataViewRowState.CurrentRows)
                 Case "TOT"
-                    grdApp.DataSource = dt.Select.CopyToDataTable
+                    grdApp.DataSource = dt.DefaultView
                 Case "NEW"
-                    grdApp.DataSource = dt.Select("[PT_NO] is null and [DBC_BOOKCANCEL]='N'").CopyToDataTable
+                    grdApp.DataSource = New DataView(dt, "[PT_NO] is null and [DBC_BOOKCANCEL]='N'", "", DataViewRowState.CurrentRows)
                 Case "CON"
-                    grdApp.DataSource = dt.Select("[DBC_CONFIRM]='Y' and [DBC_BOOKCANCEL]='N'").CopyToDataTable
+                    grdApp.DataSource = New DataView(dt, "[DBC_CONFIRM]='Y' and [DBC_BOOKCANCEL]='N'", "", DataViewRowState.CurrentRows)
                 Case "CAN"
-                    grdApp.DataSource = dt.Select("[DBC_BOOKCANCEL]='Y'").CopyToDataTable
+                    grdApp.DataSource = New DataView(dt, "[DBC_BOOKCANCEL]='Y'", "", DataViewRowState.CurrentRows)
             End Select
 
             grdApp.DataBind()
