@@ -28,4 +28,38 @@ Public Class AppointmentDetailsTests
         Next
     End Sub
 
+    <Fact>
+    Public Sub SendsAUserWithoutSessionToTheErrorForm()
+        For Each http As HttpClient In {Site.Client(Nothing), Site.Client("")}
+            Dim response = http.GetAsync("/Dialysis/AppointmentDetails.aspx?Equipment=X&FromDate=01/03/2026&ToDate=31/03/2026&Type=TOT").Result
+            Assert.Equal("/Dialysis/ErrorForm.aspx", response.RequestMessage.RequestUri.AbsolutePath)
+            Assert.Equal("Session Expired.", response.Content.ReadAsStringAsync().Result)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub RejectsDatesNotInDayMonthYear()
+        Dim http As HttpClient = Site.Client("U1")
+        Dim html As String = Site.Page(http, "Equipment=X&FromDate=2026-03-01&ToDate=31/03/2026&Type=TOT")
+        Assert.StartsWith("Invalid From Date.", html)
+        Assert.Empty(Site.Rows(html))
+        html = Site.Page(http, "Equipment=X&FromDate=01/03/2026&ToDate=31/02/2026&Type=TOT")
+        Assert.StartsWith("Invalid To Date.", html)
+    End Sub
+
+    <Fact>
+    Public Sub ShowsAnEmptyGridWhereNoAppointmentMatches()
+        Dim machine As String = Site.NewMachine()
+        Site.Book(machine, "P1", "Booked", #3/1/2026#, "N", "Y")
+        Dim http As HttpClient = Site.Client("U1")
+        For Each query As String In {"FromDate=01/03/2026&ToDate=31/03/2026&Type=CAN",
+                                     "FromDate=01/04/2026&ToDate=30/04/2026&Type=TOT",
+                                     "FromDate=01/03/2026&ToDate=31/03/2026&Type=XYZ"}
+            Dim html As String = Site.Page(http, "Equipment=" & machine & "&" & query)
+            Assert.Contains("id=""Grouplist""", html)
+            Assert.Empty(Site.Rows(html))
+            Assert.DoesNotContain("Failed to Retrieve", html)
+        Next
+    End Sub
+
 End Class
